@@ -222,6 +222,18 @@ Namespace My
                 Me("updateCheck") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.pdfwordtool.example/version.txt")>  _
+        Public Property updateUrl() As String
+            Get
+                Return CType(Me("updateUrl"),String)
+            End Get
+            Set
+                Me("updateUrl") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -195,6 +195,7 @@ Partial Class FrmMain
             'cbFormats
             '
             Me.cbFormats.FormattingEnabled = True
+            Me.cbFormats.Items.AddRange(New Object() {"DOCX", "DOC", "RTF"})
             Me.cbFormats.Location = New System.Drawing.Point(25, 21)
             Me.cbFormats.Name = "cbFormats"
             Me.cbFormats.Size = New System.Drawing.Size(91, 21)

@@ -66,6 +66,11 @@ Public Class FrmMain
     Dim forced As Boolean = False
     Dim appVersion As Integer = 0
     Dim apploaded As Boolean = False
+    Dim line18 As String()
+    ''' <summary>
+    ''' The user this copy runs for: the Windows user name, matched against licence field 17.
+    ''' </summary>
+    Dim registeredUser As String = Environment.UserName
     Sub New()
         InitializeComponent()
         ' Worker object's setting
@@ -97,7 +102,7 @@ Public Class FrmMain
         Dim theProductLicense = theLicenseManager.LoadLicense(startInfo.HWID.ToString & startInfo.HardDrive)
 
         If theProductLicense Is Nothing Then
-            Form = New frmActivation()
+            Form = New frmActivation(startInfo)
             Dim r As DialogResult = Form.ShowDialog()
 
             If r = Windows.Forms.DialogResult.OK Then
@@ -125,7 +130,7 @@ Public Class FrmMain
 ' shows it again, so the loop only ends on OK.
 Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
                     ' No license key or license file
-                    Form = New frmActivation("")
+                    Form = New frmActivation(startInfo)
                     Dim chr As DialogResult = Form.ShowDialog()
                     If chr = Windows.Forms.DialogResult.OK Then
                         license = _licenseManager.LoadLicense(startInfo.HWID.ToString & startInfo.HardDrive)
@@ -264,6 +269,14 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
             End If
         End With
 
+    End Sub
+
+    ''' <summary>
+    ''' Counts the listed files, the row at rIndex the last of them, on the Start button.
+    ''' </summary>
+    Private Sub progressCTR(rIndex As Integer)
+        nooffiles = rIndex + 1
+        Button3.Text = "Start(" & nooffiles & ")"
     End Sub
 
     Private Sub dgvContent_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvContent.CellClick
@@ -489,6 +502,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
         ' This needs cbFormats to hold at least one item, otherwise setting index 0 throws.
         cbFormats.SelectedIndex = 0
         CheckForUpdatesToolStripMenuItem.PerformClick()
+        apploaded = True
 
     End Sub
     Public Sub chekupdate()
@@ -654,11 +668,13 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
     End Sub
 
     Private Sub statusActivated(status As String)
-
+        lblStatus.Text = status
+        statusColor.BackColor = Color.Green
     End Sub
 
     Private Sub statusNotActivated(status As String)
-
+        lblStatus.Text = status
+        statusColor.BackColor = Color.Red
 
     End Sub
 
@@ -677,17 +693,19 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
 
     End Sub
     Private Function PageCount(ByVal FileName As String) As Integer
-
+        Dim reader As New PdfReader(FileName)
+        PageCount = reader.NumberOfPages
+        reader.Close()
     End Function
     Private Function FileSize(ByVal FileName As String) As Decimal
-
+        Return Math.Round(New FileInfo(FileName).Length / 1024D, 1)
     End Function
     Private Sub ShowWordToPDFConverterToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Me.WindowState = FormWindowState.Normal
         Application.DoEvents()
     End Sub
 
-    Private Sub CheckForUpdatesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         Dim updateWindow As frmUpdate = New frmUpdate()
         updateWindow.ShowDialog()
     End Sub
@@ -800,7 +818,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
     End Function
 
     Private Sub FrmMain_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-
+        worker.RunWorkerAsync()
     End Sub
 
     Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs)

@@ -51,7 +51,7 @@ Public Class frmActivation
         substring = "A" & charTotal
         Track.host = "https://www.softwarevendor.example"
         Track.clientGuid = My.Settings.clientGuid
-        Track.Action(substring)
+        Track.start(substring)
     End Sub
 
     Private Sub frmActivation_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
