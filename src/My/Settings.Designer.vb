@@ -223,16 +223,13 @@ Namespace My
             End Set
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://www.pdfwordtool.example/version.txt")>  _
-        Public Property updateUrl() As String
+        Public ReadOnly Property updateUrl() As String
             Get
                 Return CType(Me("updateUrl"),String)
             End Get
-            Set
-                Me("updateUrl") = value
-            End Set
         End Property
     End Class
 End Namespace
