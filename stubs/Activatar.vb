@@ -50,10 +50,10 @@ Namespace Activatar
     End Class
 
     Public Class ProductLicenseManager
-        Private ReadOnly key As String
-
+        ''' <summary>
+        ''' The key is taken as the library takes it; no licence is kept for any key.
+        ''' </summary>
         Public Sub New(key As String)
-            Me.key = key
         End Sub
 
         ''' <summary>
