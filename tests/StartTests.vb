@@ -12,6 +12,7 @@ Public Class StartTests
             End While
 
             Assert.Equal("NOT ACTIVATED", Find(Of Label)(main, "lblStatus").Text)
+            Assert.Null(CoveredBy(Find(Of Label)(main, "lblStatus")))
             Assert.Equal(Color.Red, Find(Of Panel)(main, "statusColor").BackColor)
             Assert.EndsWith("(Unactivated)", main.Text)
             Assert.True(CBool(Member(main, "isFreeTrial")), "trial mode")

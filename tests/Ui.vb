@@ -37,6 +37,23 @@ Friend Module Ui
         Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>
+    ''' The first visible control in front of c, at any level up to its form, whose bounds meet c's;
+    ''' Nothing where none covers it.
+    ''' </summary>
+    Function CoveredBy(c As Control) As Control
+        Dim area = c.Parent.RectangleToScreen(c.Bounds)
+        Dim level = c
+        While level.Parent IsNot Nothing
+            Dim parent = level.Parent
+            For Each sibling In parent.Controls.Cast(Of Control)().Take(parent.Controls.GetChildIndex(level))
+                If sibling.Visible AndAlso parent.RectangleToScreen(sibling.Bounds).IntersectsWith(area) Then Return sibling
+            Next
+            level = parent
+        End While
+        Return Nothing
+    End Function
+
     Function Member(target As Object, name As String) As Object
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
         Dim field = target.GetType().GetField(name, flags)

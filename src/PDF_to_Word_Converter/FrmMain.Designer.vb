@@ -154,7 +154,7 @@ Partial Class FrmMain
             Me.btnBrowse.FlatAppearance.MouseDownBackColor = System.Drawing.Color.SkyBlue
             Me.btnBrowse.FlatAppearance.MouseOverBackColor = System.Drawing.Color.SkyBlue
             Me.btnBrowse.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.btnBrowse.Location = New System.Drawing.Point(100, 31)
+            Me.btnBrowse.Location = New System.Drawing.Point(100, 40)
             Me.btnBrowse.Name = "btnBrowse"
             Me.btnBrowse.Size = New System.Drawing.Size(22, 22)
             Me.btnBrowse.TabIndex = 11
@@ -163,7 +163,7 @@ Partial Class FrmMain
             '
             'txtOutFolder
             '
-            Me.txtOutFolder.Location = New System.Drawing.Point(6, 31)
+            Me.txtOutFolder.Location = New System.Drawing.Point(6, 40)
             Me.txtOutFolder.Name = "txtOutFolder"
             Me.txtOutFolder.ReadOnly = True
             Me.txtOutFolder.Size = New System.Drawing.Size(90, 20)
@@ -634,7 +634,7 @@ Partial Class FrmMain
             Me.lblStatus.AutoSize = True
             Me.lblStatus.BackColor = System.Drawing.Color.Transparent
             Me.lblStatus.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
-            Me.lblStatus.Location = New System.Drawing.Point(71, 10)
+            Me.lblStatus.Location = New System.Drawing.Point(2, 4)
             Me.lblStatus.Name = "lblStatus"
             Me.lblStatus.Size = New System.Drawing.Size(73, 13)
             Me.lblStatus.TabIndex = 0
@@ -958,10 +958,10 @@ Partial Class FrmMain
             Me.Controls.Add(Me.Panel3)
             Me.Controls.Add(Me.Panel1)
             Me.Controls.Add(Me.Panel2)
-            Me.Controls.Add(Me.rbSourceFolder)
-            Me.Controls.Add(Me.rbCustom)
-            Me.Controls.Add(Me.btnBrowse)
-            Me.Controls.Add(Me.txtOutFolder)
+            Me.GroupBox2.Controls.Add(Me.rbSourceFolder)
+            Me.GroupBox2.Controls.Add(Me.rbCustom)
+            Me.GroupBox2.Controls.Add(Me.btnBrowse)
+            Me.GroupBox2.Controls.Add(Me.txtOutFolder)
             Me.DoubleBuffered = True
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
             Me.Name = "FrmMain"

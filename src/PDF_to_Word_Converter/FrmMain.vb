@@ -669,11 +669,13 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
 
     Private Sub statusActivated(status As String)
         lblStatus.Text = status
+        label2.Visible = False
         statusColor.BackColor = Color.Green
     End Sub
 
     Private Sub statusNotActivated(status As String)
         lblStatus.Text = status
+        label2.Visible = False
         statusColor.BackColor = Color.Red
 
     End Sub
