@@ -18,7 +18,7 @@ Public Class AddFilesTests
     End Function
 
     <Fact>
-    Sub AddFilesListsEachPdfWithItsPagesAndSizeSkipsANamelessOneAndCountsThemOnStart()
+    Sub AddFilesListsEachPdfWithItsPagesAndSizeSkipsANamelessOneCountsThemOnStartAndACancelAddsNothing()
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Dim files = {MakePdf(folder, "one.pdf", 1), MakePdf(folder, "three.pdf", 3), MakePdf(folder, ".pdf", 2)}
@@ -44,6 +44,11 @@ Public Class AddFilesTests
                 Assert.Equal("Waiting...", cells(4).Value)
             Next
             Assert.Equal("Start(2)", Find(Of Button)(main, "Button3").Text)
+
+            ' Opening the dialog again and pressing Cancel adds nothing.
+            WhenOpen(Of Form)(Sub(dialog) AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick(), main)
+            Find(Of Button)(main, "btnFileAdd").PerformClick()
+            Assert.Equal(2, rows.Count)
         End Using
     End Sub
 

@@ -211,7 +211,8 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
         With OpenFileDialog1
             .Filter = "PDF Files (*.pdf)|*.pdf"
 
-            .ShowDialog()
+            ' Cancel adds nothing; FileNames would still hold the previous selection.
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
 
             For Each f As String In .FileNames
 
@@ -304,7 +305,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
                         output = txtOutFolder.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".txt"
                     End If
                     toPlainText(address, output)
-                    currentRow.Cells(1).Value = 100
+                    currentRow.Cells(2).Value = 100
                 Case 8
                     output = System.IO.Path.GetDirectoryName(address) & "\" & outputOption & System.IO.Path.GetFileNameWithoutExtension(address) & ".txt"
 
