@@ -6,7 +6,6 @@ Imports System.ServiceModel
 Imports System.Threading
 Imports System.Text.RegularExpressions
 Imports System.Text
-Imports PDF_to_Word_Converter.PDF_to_Word_Converter
 Imports Activatar
 
 Namespace PDF_to_Word_Converter
@@ -28,7 +27,7 @@ Public Class FrmMain
     Dim success As Boolean
     Dim selectedfiles As List(Of Integer)
     Dim isSourceFolder As Boolean
-    Dim extnsion As String
+    Dim extension As String
     Dim docFormat As DocumentFormat = New DocumentFormat
     Dim outputOption As String = ""
     Dim wordCount As StringBuilder
@@ -288,7 +287,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
         Try
             Dim currentRow As DataGridViewRow = dgvContent.Rows(rIndex)
             Dim output As String = ""
-            Dim address As String = CType(currentRow.Cells(5), DataGridViewTextBoxCell).Value.ToString
+            Dim address As String = currentRow.Cells(5).Value.ToString
 
             ' The branch depends on the column of the first selected cell, not on rIndex. Column 7
             ' writes plain text and column 8 runs OCR to text. Any other column does nothing and
@@ -319,38 +318,37 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
                 Case Else
             End Select
 
-        Catch swe As Exception
+        Catch ex As Exception
             Return False
         End Try
         Return True
     End Function
     Private Function killSingleProcess(rIndex As Integer) As Boolean
         Try
-            Dim pts As System.Windows.Forms.DataGridViewRow = dgvContent.Rows(rIndex)
-            Dim address As String = CType(pts.Cells(5), DataGridViewTextBoxCell).Value.ToString
-            Dim missingFiles As Integer = 0
-            Dim filec As Boolean = False
+            Dim currentRow As DataGridViewRow = dgvContent.Rows(rIndex)
+            Dim address As String = currentRow.Cells(5).Value.ToString
+            Dim nonEmptyFound As Boolean = False
             Dim oldFile As String = System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".pdf"
             ' The pattern name*.pdf also matches the source PDF itself. So the cancel branch below
             ' runs only when every match, the source included, is zero length.
-            Dim newFilesLoc As String() = System.IO.Directory.GetFiles(System.IO.Path.GetDirectoryName(address), System.IO.Path.GetFileNameWithoutExtension(address) & "*.pdf", SearchOption.TopDirectoryOnly)
-            Dim pdft As String = System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".tmp"
+            Dim matchingFiles As String() = System.IO.Directory.GetFiles(System.IO.Path.GetDirectoryName(address), System.IO.Path.GetFileNameWithoutExtension(address) & "*.pdf", SearchOption.TopDirectoryOnly)
+            Dim tempFile As String = System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".tmp"
 
             ' A .tmp file beside the source, or output to the source folder, makes this return
             ' True without cancelling anything.
-            If File.Exists(pdft) Then
+            If File.Exists(tempFile) Then
                 Return True
             End If
             If isSourceFolder Then
                 Return True
             End If
 
-            For Each f As String In newFilesLoc
+            For Each f As String In matchingFiles
                 If FileLen(f) <> 0 Then
-                    filec = True
+                    nonEmptyFound = True
                 End If
             Next
-            If filec = False Then
+            If nonEmptyFound = False Then
 
                 ' This line throws when ts is empty. The exception is caught, and the method
                 ' returns False with the row unchanged.
@@ -362,7 +360,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
 
                 ' The status is set before the copy. A failing copy still leaves "Cancelled"
                 ' showing, even though the method returns False.
-                pts.Cells(4).Value = "Cancelled"
+                currentRow.Cells(4).Value = "Cancelled"
                 If System.IO.File.Exists(oldFile) Then
                     If Not FileLen(oldFile) = 0 Then
                         ' File.Copy does not overwrite. If the .txt already exists it throws, and
@@ -374,34 +372,33 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
 
             End If
 
-        Catch swe As Exception
+        Catch ex As Exception
             Return False
         End Try
         Return True
     End Function
     Private Function killProcess(rIndex As Integer) As Boolean
         Try
-            Dim pts As System.Windows.Forms.DataGridViewRow = dgvContent.Rows(rIndex)
-            Dim address As String = CType(pts.Cells(5), DataGridViewTextBoxCell).Value.ToString
-            Dim missingFiles As Integer = 0
-            Dim filec As Boolean = False
+            Dim currentRow As DataGridViewRow = dgvContent.Rows(rIndex)
+            Dim address As String = currentRow.Cells(5).Value.ToString
+            Dim nonEmptyFound As Boolean = False
             Dim oldFile As String = System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".pdf"
-            Dim newFilesLoc As String() = System.IO.Directory.GetFiles(System.IO.Path.GetDirectoryName(address), System.IO.Path.GetFileNameWithoutExtension(address) & "*.pdf", SearchOption.TopDirectoryOnly)
-            Dim pdft As String = System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".tmp"
+            Dim matchingFiles As String() = System.IO.Directory.GetFiles(System.IO.Path.GetDirectoryName(address), System.IO.Path.GetFileNameWithoutExtension(address) & "*.pdf", SearchOption.TopDirectoryOnly)
+            Dim tempFile As String = System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".tmp"
 
-            If File.Exists(pdft) Then
+            If File.Exists(tempFile) Then
                 Return True
             End If
             If isSourceFolder Then
                 Return True
             End If
 
-            For Each f As String In newFilesLoc
+            For Each f As String In matchingFiles
                 If FileLen(f) <> 0 Then
-                    filec = True
+                    nonEmptyFound = True
                 End If
             Next
-            If filec = False Then
+            If nonEmptyFound = False Then
 
                 ' This is the same cancel logic as killSingleProcess, but it works on the th
                 ' thread list instead of ts.
@@ -411,7 +408,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
 
                 End If
 
-                pts.Cells(4).Value = "Cancelled"
+                currentRow.Cells(4).Value = "Cancelled"
                 If System.IO.File.Exists(oldFile) Then
                     If Not FileLen(oldFile) = 0 Then
                         File.Copy(oldFile, System.IO.Path.GetDirectoryName(address) & "\" & System.IO.Path.GetFileNameWithoutExtension(address) & ".txt")
@@ -422,7 +419,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
 
             End If
 
-        Catch swe As Exception
+        Catch ex As Exception
             Return False
         End Try
         Return True
@@ -446,7 +443,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
             Else
                 Return True
             End If
-        Catch swe As Exception
+        Catch ex As Exception
             Return False
         End Try
     End Function
@@ -506,7 +503,7 @@ Loopactivations:            If Not r = Windows.Forms.DialogResult.OK Then
         apploaded = True
 
     End Sub
-    Public Sub chekupdate()
+    Public Sub checkUpdate()
 
     End Sub
     Public Function LoadSettings()
