@@ -13,10 +13,10 @@ Public NotInheritable Class Track
     ''' </summary>
     Public Shared Sub Action(page As String)
 
-        Dim e = New PageViewAnalyticsRequest(factory)
-        e.ClientId = My.Settings.clientGuid
-        e.DocumentPath = page
-        e.Send()
+        Dim request = New PageViewAnalyticsRequest(factory)
+        request.ClientId = My.Settings.clientGuid
+        request.DocumentPath = page
+        request.Send()
 
 
     End Sub
@@ -29,11 +29,10 @@ Public NotInheritable Class Track
         ' Rebuilt from host on every call; set host first.
         factory = New GoogleAnalyticsRequestFactory(host)
 
-        Dim clientId As Guid = My.Settings.clientGuid
-        Dim e = New PageViewAnalyticsRequest(factory)
-        e.ClientId = clientId
-        e.DocumentPath = page
-        e.Send()
+        Dim request = New PageViewAnalyticsRequest(factory)
+        request.ClientId = My.Settings.clientGuid
+        request.DocumentPath = page
+        request.Send()
 
     End Sub
 

@@ -10,7 +10,7 @@ Public Class FrmAccountDetails
     Private Sub FrmAccountDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim info As New AppInfo()
         lblUser.Text = "User: " & Environment.UserName
-        lblHardwareKey.Text = "Hardware key: " & info.HWID.ToString & info.HardDrive
+        lblHardwareKey.Text = "Hardware key: " & info.HWID & info.HardDrive
     End Sub
 
 End Class

@@ -40,7 +40,7 @@ Public Class frmActivation
     ''' </summary>
     Public Sub injectAffiliate()
 
-        Dim substring As String
+        Dim page As String
         Dim charTotal As Integer = 0
 
         For Each currentChar As Char In affiliate_id
@@ -48,10 +48,10 @@ Public Class frmActivation
         Next
         ' For "230": 50+51+48 = 149, giving "A149"; digit order is lost, so "320" sends the same
         ' path.
-        substring = "A" & charTotal
+        page = "A" & charTotal
         Track.host = "https://www.softwarevendor.example"
         Track.clientGuid = My.Settings.clientGuid
-        Track.start(substring)
+        Track.start(page)
     End Sub
 
     Private Sub frmActivation_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
