@@ -9,7 +9,7 @@ Public NotInheritable Class Track
     Public Shared Property host As String
 
     ''' <summary>
-    ''' Sends on the shared factory that the last start call built from host.
+    ''' Requires a prior start call, which alone creates the shared factory.
     ''' </summary>
     Public Shared Sub Action(page As String)
 
